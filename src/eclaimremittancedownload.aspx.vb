@@ -13,10 +13,11 @@ Imports System.Drawing
 
 Partial Class EClaimRemittance
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
     Dim classObject As New ClassDbFunctions
-    Dim oldebcon As New OleDb.OleDbConnection
-    Dim trans As OleDb.OleDbTransaction
-    Dim scrcon As New OleDb.OleDbCommand
+    Dim oldebcon As New Odbc.OdbcConnection
+    Dim trans As Odbc.OdbcTransaction
+    Dim scrcon As New Odbc.OdbcCommand
     Dim ssql, erstring, dhalogin, dhapass As String
     Dim xmlTransactions As String
     Dim errorMessage As String
@@ -41,7 +42,7 @@ Partial Class EClaimRemittance
     Private xmlDoc As New XmlDocument()
     Private xmlNod As XmlNode
     Private cnt As Integer = 0
-    Private adpBill As New OleDb.OleDbDataAdapter()
+    Private adpBill As New Odbc.OdbcDataAdapter()
     Dim Transervice As New Dhaservice.ValidateTransactions()
 
 
@@ -609,7 +610,7 @@ Partial Class EClaimRemittance
 
         Dim objclaim As Cylaza.Mediware.CAS.Domain.EClaimBLL = New Cylaza.Mediware.CAS.Domain.EClaimBLL()
         Dim objclaimremmitance As Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL = New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL()
-        Dim loadAdapter As OleDb.OleDbDataAdapter
+        Dim loadAdapter As Odbc.OdbcDataAdapter
         Dim Path, mulihosp As String
         Path = ""
         Path = Server.MapPath(".") + "\ReportFolder\"
@@ -671,7 +672,7 @@ Partial Class EClaimRemittance
             Transdte = TransactionDates
 
         End If
-        loadAdapter = New OleDb.OleDbDataAdapter()
+        loadAdapter = New Odbc.OdbcDataAdapter()
         Try
             Dim objrembllnew As New EclaimRemitanceLoadxmlDto()
             objrembllnew.RecordCount = RecordCount
