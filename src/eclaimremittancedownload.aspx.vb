@@ -555,7 +555,7 @@ Partial Class EClaimRemittance
         SINo.Columns.Add("FileName")
         SINo.Columns.Add("ReceiverID")
         SINo.Columns.Add("SenderID")
-        SINo.Columns.Add("TransactionDate")
+        SINo.Columns.Add("TransactionDate", GetType(Date))
         SINo.Columns.Add("RecordCount")
         SINo.Columns.Add("IsDownloaded")
         For Each xmlNod As XmlNode In xmlDocnew.SelectNodes("Files/File")
@@ -691,7 +691,7 @@ Partial Class EClaimRemittance
                 Exit Sub
             End If
 
-            File.AppendAllText(Path & "RAFiles\" + System.IO.Path.GetFileName(strfilename + "-" + strfileid + ".xml"), filePath)
+            File.AppendAllText(Path & "RAFiles\" + System.IO.Path.GetFileName(filename + "-" + strfileid + ".xml"), xmlDoc.OuterXml)
             RunScript("ShowError('Warning','Data Updated Successfully');", True)
 
 
