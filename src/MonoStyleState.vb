@@ -4,7 +4,7 @@
 Partial Class EClaimRemittance
 
     Private Sub ReparseStyles(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PreLoad
-        ReparseStyles(Me)
+        If IsPostBack Then ReparseStyles(Me)
     End Sub
 
     Private Shared Sub ReparseStyles(ByVal parent As Control)

@@ -1,6 +1,6 @@
 -- Data of the tests: hospital H01 receives as MF1234; H02 is a second hospital of the same installation.
 INSERT INTO eclaim_settings (param_name, param_value) VALUES
-    ('DHALoginName', 'tester'), ('DHALoginPassword', 'pass1'), ('MultiHospital', 'N');
+    ('DHALoginName', 'hospital01'), ('DHALoginPassword', 'secret01'), ('MultiHospital', 'N');
 INSERT INTO hospital (hoc_code, hoc_name, head1, hoc_phone, hoc_senderid) VALUES
     ('H01', 'Test Hospital', 'Test Street 1', 'Tel 111', 'MF1234'),
     ('H02', 'Second Hospital', 'Test Street 2', 'Tel 222', 'MF5678');
