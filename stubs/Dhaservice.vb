@@ -52,13 +52,14 @@ Namespace Dhaservice
                 Dim fileId As String = Path.GetFileNameWithoutExtension(filePath)
                 Dim transDate As Date = Date.ParseExact(header.Element("TransactionDate").Value.Trim(), "dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture)
                 Dim records As Integer = CInt(header.Element("RecordCount").Value)
-                If (ePartner = "" OrElse header.Element("SenderID").Value.Trim() = ePartner) AndAlso
+                Dim senderId As String = header.Element("SenderID").Value.Trim()
+                If (ePartner = "" OrElse senderId = ePartner) AndAlso
                    transDate >= fromDate AndAlso transDate < toDate AndAlso
                    (minRecordCount = -1 OrElse records >= minRecordCount) AndAlso (maxRecordCount = -1 OrElse records <= maxRecordCount) AndAlso
                    (transactionFileName = "" OrElse Path.GetFileName(filePath) = transactionFileName) AndAlso
                    (transactionStatus <> 1 OrElse Not taken.Contains(fileId)) Then
                     files.Add(New XElement("File", New XAttribute("FileID", fileId), New XAttribute("FileName", Path.GetFileName(filePath)),
-                                           New XAttribute("SenderID", header.Element("SenderID").Value.Trim()),
+                                           New XAttribute("SenderID", senderId),
                                            New XAttribute("ReceiverID", header.Element("ReceiverID").Value.Trim()),
                                            New XAttribute("TransactionDate", transDate.ToString("dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture)),
                                            New XAttribute("RecordCount", records), New XAttribute("IsDownloaded", taken.Contains(fileId))))
