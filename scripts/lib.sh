@@ -36,6 +36,9 @@ start_site() {
     cp "$ROOT/src/bin/Release/net48/App.dll" "$site/bin/"
     mkdir -p "$site/Insurance/ReportFolder/RAFiles" "$site/Scripts"
     cp "$ROOT/node_modules/jquery/jquery.min.js" "$ROOT/node_modules/jquery-ui-dist/jquery-ui.min.js" "$site/Scripts/"
+    mkdir -p "$site/jqueryui/css/cupertino"
+    cp -r "$ROOT/node_modules/jquery-ui-built-themes/cupertino/images" "$site/jqueryui/css/cupertino/"
+    cp "$ROOT/node_modules/jquery-ui-built-themes/cupertino/jquery-ui.min.css" "$site/jqueryui/css/cupertino/jquery-ui-1.10.0.custom.css"
     sed -i "s|Database=eclaim;|Database=$3;|; s|value=\"stubs/inbox\"|value=\"$4\"|" "$site/web.config"
     cat > "$run/nginx.conf" <<EOF
 daemon on;
