@@ -33,6 +33,14 @@ Public Class RemittanceRulesTests
     End Sub
 
     <Fact>
+    Public Sub A_transaction_date_without_a_time_is_stored_as_that_day()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "RA-INS001-date-only.xml")
+        IO.File.WriteAllText(file, IO.File.ReadAllText(Path.Combine(DataDir, "upload", "RA-INS001-manual.xml")).Replace("20/11/2026 08:30", "20/11/2026"))
+        Assert.Equal("", Store(file))
+        Assert.Equal("20/11/2026 00:00", remittances.GetRemitanceDetails("", "", Nothing, Nothing, "TPA", "", "", "", "").Rows(0)("TRANS_DATE"))
+    End Sub
+
+    <Fact>
     Public Sub Search_filters_by_number_file_name_and_transaction_dates()
         Store("inbox/RA-INS001-3.xml")
         Store("inbox/RA-TPA001-1.xml")
