@@ -52,7 +52,8 @@ Namespace Cylaza.Mediware.CAS.Domain
                 End Using
                 For Each claim As XmlNode In dto.XMLDoc.SelectNodes("/Remittance.Advice/Claim")
                     For Each activity As XmlNode In claim.SelectNodes("Activity")
-                        Dim denialCode As String = If(Text(activity, "DenialCode") <> "", Text(activity, "DenialCode"), Text(claim, "DenialCode"))
+                        Dim denialCode As String = Text(activity, "DenialCode")
+                        If denialCode = "" Then denialCode = Text(claim, "DenialCode")
                         Using cmd As OdbcCommand = Command(con, tran, "INSERT INTO remittance_line (rem_no, claim_id, payment_reference, activity_code, net, payment_amount, denial_code) " &
                                                            "VALUES (?, ?, ?, ?, ?, ?, ?)",
                                                            {remNo, Text(claim, "ID"), Text(claim, "PaymentReference"), Text(activity, "Code"),
