@@ -75,8 +75,11 @@ Partial Class EClaimRemittance
             RunScript("ShowError('Warning','Select XML File');")
             Exit Sub
         End If
-        If FileUpload.FileName.ToUpper().Contains(".XML") Then
+        If FileUpload.FileName.ToUpper().EndsWith(".XML") Then
             path = Server.MapPath(".") & "\ReportFolder\" & System.IO.Path.GetFileName(FileUpload.FileName)
+        Else
+            RunScript("ShowError('Warning','Select XML File');")
+            Exit Sub
         End If
         If System.IO.File.Exists(path) Then
             Kill(path)
@@ -92,7 +95,7 @@ Partial Class EClaimRemittance
         ScriptManager.RegisterClientScriptBlock(Me.Page, Me.GetType(), DateTime.Now.ToString("yyyyMMddHHmmss") & Rnd(1500), Script, True)
     End Sub
     Public Function setalert(ByVal control As String) As Boolean
-        ScriptManager.RegisterClientScriptBlock(Me.Page, Me.GetType(), "setalert", "<script language='javascript'>alert('" + control + "');</script>", False)
+        ScriptManager.RegisterClientScriptBlock(Me.Page, Me.GetType(), "setalert", "<script language='javascript'>alert('" + HttpUtility.JavaScriptStringEncode(control) + "');</script>", False)
         Return True
     End Function
     Private Sub ShowMessage(ByVal sMessage As String, Optional ByVal bAutoHide As Boolean = True)
@@ -228,7 +231,7 @@ Partial Class EClaimRemittance
             todate = str1
         End If
 
-        If frdate > todate Then
+        If str1 <> "" AndAlso frdate > todate Then
             RunScript("ShowError('Warning','From Date Cannot Be Greater Than To Date');", True)
             Exit Sub
         End If
@@ -454,7 +457,7 @@ Partial Class EClaimRemittance
             End If
             todate = str1
         End If
-        If frdate > todate Then
+        If str1 <> "" AndAlso frdate > todate Then
             RunScript("ShowError('Warning','From Date Cannot Be Greater Than To Date');", True)
         Else
             DownloadXmlFile()
@@ -768,7 +771,7 @@ Partial Class EClaimRemittance
                 Exit Sub
             End If
             If Not IsNothing(filedata) Then
-                stresultvalue = System.Text.Encoding.ASCII.GetString(filedata)
+                stresultvalue = System.Text.Encoding.UTF8.GetString(filedata)
 
                 Dim ss = Split(stresultvalue, "<")
                 Dim firstElem = ss(0)
@@ -871,7 +874,7 @@ Partial Class EClaimRemittance
 
                 End If
                 If Not IsNothing(filedata) Then
-                    stresultvalue = System.Text.Encoding.ASCII.GetString(filedata)
+                    stresultvalue = System.Text.Encoding.UTF8.GetString(filedata)
 
                     Dim ss = Split(stresultvalue, "<")
                     Dim firstElem = ss(0)

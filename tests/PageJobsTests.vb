@@ -39,6 +39,8 @@ Public Class PageJobsTests
 
     <Theory>
     <InlineData(Nothing, "Select XML File")>
+    <InlineData("notes.txt", "Select XML File")>
+    <InlineData("notes.xml.txt", "Select XML File")>
     <InlineData("malformed.xml", "Invalid Xml Format.Please Verify It..")>
     <InlineData("other-receiver.xml", "Selected Xml does not  belongs to  the Current Hospital remittance.Please verify Remittance advice ReciverID")>
     Public Sub Manual_process_refuses_a_file_it_cannot_take(ByVal file As String, ByVal message As String)
