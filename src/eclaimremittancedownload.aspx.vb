@@ -129,7 +129,7 @@ Partial Class EClaimRemittance
         Response.AddHeader("content-disposition", "attachment; filename=" + fileName)
         Response.ContentType = "application/excel"
         Dim objeclaim As New Cylaza.Mediware.CAS.Domain.EClaimBLL
-        Dim objeclaimremmitance As New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL
+        Dim objeclaimremittance As New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL
         Dim multihosp As String = objeclaim.GetMultihosp()
 
 
@@ -139,7 +139,7 @@ Partial Class EClaimRemittance
         Dim ftcontact As String = ""
         Dim hosname As String = ""
 
-        dths = objeclaimremmitance.GetHospitalAddr(multihosp, Trim(Session("HoCode")))
+        dths = objeclaimremittance.GetHospitalAddr(multihosp, Trim(Session("HoCode")))
 
         If dths.Rows.Count > 0 Then
 
@@ -155,7 +155,7 @@ Partial Class EClaimRemittance
         End If
 
         Dim username As String
-        username = objeclaimremmitance.GetUsername(SLogid)
+        username = objeclaimremittance.GetUsername(SLogid)
 
 
         dgGridId.HeaderStyle.Font.Bold = True
@@ -186,8 +186,8 @@ Partial Class EClaimRemittance
     Protected Sub btnSubSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSubSearch.Click
 
         Dim objremit As Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL = New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL()
-        Dim str As String = txtSubFrom.Value
-        Dim str1 As String = txtSubTo.Value
+        Dim fromText As String = txtSubFrom.Value
+        Dim toText As String = txtSubTo.Value
         Dim subcode As String
         Dim subname As String
         If hidTPACode.Value <> "" Then
@@ -211,27 +211,27 @@ Partial Class EClaimRemittance
             End If
         End If
 
-        If str <> "" Then
-            erstring = classObject.Datevalidnew(str, erstring)
+        If fromText <> "" Then
+            erstring = classObject.Datevalidnew(fromText, erstring)
             If erstring <> "" Then
                 RunScript("ShowError('Warning','Invalid From Date');", True)
                 Exit Sub
             End If
-            frdate = str
+            frdate = fromText
         End If
 
-        If str1 <> "" Then
+        If toText <> "" Then
 
 
-            erstring = classObject.Datevalidnew(str1, erstring)
+            erstring = classObject.Datevalidnew(toText, erstring)
             If erstring <> "" Then
                 RunScript("ShowError('Warning','Invalid To Date');", True)
                 Exit Sub
             End If
-            todate = str1
+            todate = toText
         End If
 
-        If str1 <> "" AndAlso frdate > todate Then
+        If toText <> "" AndAlso frdate > todate Then
             RunScript("ShowError('Warning','From Date Cannot Be Greater Than To Date');", True)
             Exit Sub
         End If
@@ -355,7 +355,7 @@ Partial Class EClaimRemittance
         Dim sw As New System.IO.StringWriter()
         Dim hw As New System.Web.UI.HtmlTextWriter(sw)
         Dim objeclaim As New Cylaza.Mediware.CAS.Domain.EClaimBLL
-        Dim objeclaimremmitance As New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL
+        Dim objeclaimremittance As New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL
         Response.Clear()
         Response.Buffer = True
         Response.Charset = ""
@@ -370,7 +370,7 @@ Partial Class EClaimRemittance
         Dim foot As String = ""
         Dim ftcontact As String = ""
         Dim hosname As String = ""
-        dths = objeclaimremmitance.GetHospitalAddr(multihosp, Trim(Session("HoCode")))
+        dths = objeclaimremittance.GetHospitalAddr(multihosp, Trim(Session("HoCode")))
 
         If dths.Rows.Count > 0 Then
 
@@ -388,7 +388,7 @@ Partial Class EClaimRemittance
         Response.Write("<br><span style='color:Purple;'>" & "No.of Claims  : " & lblClaimCount.Text & "</span>")
 
         Dim username As String
-        username = objeclaimremmitance.GetUsername(SLogid)
+        username = objeclaimremittance.GetUsername(SLogid)
 
 
         DgDetail.HeaderStyle.Font.Bold = True
@@ -434,30 +434,30 @@ Partial Class EClaimRemittance
 
     Protected Sub Searchbtn_Click(sender As Object, e As EventArgs) Handles Searchbtn.Click
 
-        Dim str As String = txtfromdt.Value
-        Dim str1 As String = txttodt.Value
+        Dim fromText As String = txtfromdt.Value
+        Dim toText As String = txttodt.Value
 
         Dim frdate As Date
         Dim todate As Date
-        If str <> "" Then
+        If fromText <> "" Then
 
-            erstring = classObject.Datevalidnew(str, erstring)
+            erstring = classObject.Datevalidnew(fromText, erstring)
             If erstring <> "" Then
                 RunScript("ShowError('Warning','Invalid From Date');", True)
                 Exit Sub
             End If
-            frdate = str
+            frdate = fromText
         End If
-        If str1 <> "" Then
+        If toText <> "" Then
 
-            erstring = classObject.Datevalidnew(str1, erstring)
+            erstring = classObject.Datevalidnew(toText, erstring)
             If erstring <> "" Then
                 RunScript("ShowError('Warning','Invalid To Date');", True)
                 Exit Sub
             End If
-            todate = str1
+            todate = toText
         End If
-        If str1 <> "" AndAlso frdate > todate Then
+        If toText <> "" AndAlso frdate > todate Then
             RunScript("ShowError('Warning','From Date Cannot Be Greater Than To Date');", True)
         Else
             DownloadXmlFile()
@@ -530,7 +530,7 @@ Partial Class EClaimRemittance
         Dim RecCount As Integer
         RecCount = 0
         Dim xmlDocnew As New XmlDocument()
-        Dim SINo As New System.Data.DataTable()
+        Dim fileTable As New System.Data.DataTable()
 
         Dim serial As Integer = 0
 
@@ -553,17 +553,17 @@ Partial Class EClaimRemittance
         End If
 
         xmlDocnew.LoadXml(xmlTransactions)
-        SINo.Columns.Add("SINo")
-        SINo.Columns.Add("FileID")
-        SINo.Columns.Add("FileName")
-        SINo.Columns.Add("ReceiverID")
-        SINo.Columns.Add("SenderID")
-        SINo.Columns.Add("TransactionDate", GetType(Date))
-        SINo.Columns.Add("RecordCount")
-        SINo.Columns.Add("IsDownloaded")
+        fileTable.Columns.Add("SINo")
+        fileTable.Columns.Add("FileID")
+        fileTable.Columns.Add("FileName")
+        fileTable.Columns.Add("ReceiverID")
+        fileTable.Columns.Add("SenderID")
+        fileTable.Columns.Add("TransactionDate", GetType(Date))
+        fileTable.Columns.Add("RecordCount")
+        fileTable.Columns.Add("IsDownloaded")
         For Each xmlNod As XmlNode In xmlDocnew.SelectNodes("Files/File")
             Dim FileID As String
-            Dim rowaa As DataRow
+            Dim fileRow As DataRow
             FileID = xmlNod.Attributes("FileID").Value
             Dim FileName As String
             FileName = xmlNod.Attributes("FileName").Value
@@ -578,24 +578,24 @@ Partial Class EClaimRemittance
             Dim IsDownloaded As String
             IsDownloaded = xmlNod.Attributes("IsDownloaded").Value
 
-            rowaa = SINo.NewRow()
+            fileRow = fileTable.NewRow()
             serial = serial + 1
-            rowaa("SINo") = serial
-            rowaa("FileID") = FileID
-            rowaa("FileName") = FileName
-            rowaa("ReceiverID") = ReceiverID
-            rowaa("SenderID") = fileSenderId
-            rowaa("TransactionDate") = TransactionDate
-            rowaa("RecordCount") = RecordCount
-            rowaa("IsDownloaded") = IsDownloaded
-            rowaa.EndEdit()
-            SINo.Rows.Add(rowaa)
+            fileRow("SINo") = serial
+            fileRow("FileID") = FileID
+            fileRow("FileName") = FileName
+            fileRow("ReceiverID") = ReceiverID
+            fileRow("SenderID") = fileSenderId
+            fileRow("TransactionDate") = TransactionDate
+            fileRow("RecordCount") = RecordCount
+            fileRow("IsDownloaded") = IsDownloaded
+            fileRow.EndEdit()
+            fileTable.Rows.Add(fileRow)
 
         Next
 
 
         Dim dv As DataView
-        dv = New DataView(SINo)
+        dv = New DataView(fileTable)
         dv.Sort = "TransactionDate DESC"
         Dim dt As DataTable
         dt = dv.ToTable
@@ -612,9 +612,9 @@ Partial Class EClaimRemittance
         cnt = 1
 
         Dim objclaim As Cylaza.Mediware.CAS.Domain.EClaimBLL = New Cylaza.Mediware.CAS.Domain.EClaimBLL()
-        Dim objclaimremmitance As Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL = New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL()
+        Dim objclaimremittance As Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL = New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL()
         Dim loadAdapter As Odbc.OdbcDataAdapter
-        Dim Path, mulihosp As String
+        Dim Path, multihosp As String
         Path = ""
         Path = Server.MapPath(".") + "\ReportFolder\"
         Try
@@ -645,8 +645,8 @@ Partial Class EClaimRemittance
         txtSenderid.Text = senderid
 
         Dim dtsender As New DataTable
-        mulihosp = objclaim.GetMultihosp()
-        dtsender = objclaimremmitance.Gethossenderid(mulihosp, Trim(Session("HoCode")))
+        multihosp = objclaim.GetMultihosp()
+        dtsender = objclaimremittance.Gethossenderid(multihosp, Trim(Session("HoCode")))
         hossendid = IIf(IsDBNull(dtsender.Rows(0)("HOC_senderid")) = True, "", dtsender.Rows(0)("HOC_senderid"))
 
         If Trim(ReciverID) <> Trim(hossendid) Then
@@ -677,18 +677,18 @@ Partial Class EClaimRemittance
         End If
         loadAdapter = New Odbc.OdbcDataAdapter()
         Try
-            Dim objrembllnew As New EclaimRemitanceLoadxmlDto()
-            objrembllnew.RecordCount = RecordCount
-            objrembllnew.Ttansdate = TransactionDate
-            objrembllnew.SenderID = Trim(senderid)
-            objrembllnew.txtfilename = Trim(filename)
-            objrembllnew.txtsenderID = Trim(txtSenderid.Text)
-            objrembllnew.UserID = Session("UserCode")
-            objrembllnew.XMLDoc = xmlDoc
-            objrembllnew.Trdate = Transdte
-            objrembllnew.hosmulti = mulihosp
-            objrembllnew.MHcode = Trim(Session("HoCode"))
-            Dim msgL As String = objclaimremmitance.LoaddummyXMLfile(objrembllnew, erstring)
+            Dim loadDto As New EclaimRemitanceLoadxmlDto()
+            loadDto.RecordCount = RecordCount
+            loadDto.Transdate = TransactionDate
+            loadDto.SenderID = Trim(senderid)
+            loadDto.txtfilename = Trim(filename)
+            loadDto.txtsenderID = Trim(txtSenderid.Text)
+            loadDto.UserID = Session("UserCode")
+            loadDto.XMLDoc = xmlDoc
+            loadDto.Trdate = Transdte
+            loadDto.hosmulti = multihosp
+            loadDto.MHcode = Trim(Session("HoCode"))
+            Dim msgL As String = objclaimremittance.LoaddummyXMLfile(loadDto, erstring)
             If msgL <> "" Then
                 RunScript("ShowError('Warning','" & msgL & "');", False)
                 Exit Sub
@@ -716,7 +716,7 @@ Partial Class EClaimRemittance
         Dim objclaim As New GenFunction()
         Dim filedet As String = ""
         Dim fileName1 As HtmlInputHidden
-        Dim resuls As Integer
+        Dim result As Integer
         Dim stresultvalue As String = ""
         hdnfileid.Value = ""
         hdnfilename.Value = ""
@@ -763,9 +763,9 @@ Partial Class EClaimRemittance
             End If
 
 
-            resuls = Transervice.DownloadTransactionFile(dhalogin, dhapass, fileid, filedet, filedata, errorMessage)
+            result = Transervice.DownloadTransactionFile(dhalogin, dhapass, fileid, filedet, filedata, errorMessage)
 
-            If resuls <> 0 Then
+            If result <> 0 Then
 
                 setalert(errorMessage)
                 Exit Sub
@@ -773,8 +773,8 @@ Partial Class EClaimRemittance
             If Not IsNothing(filedata) Then
                 stresultvalue = System.Text.Encoding.UTF8.GetString(filedata)
 
-                Dim ss = Split(stresultvalue, "<")
-                Dim firstElem = ss(0)
+                Dim parts = Split(stresultvalue, "<")
+                Dim firstElem = parts(0)
                 If stresultvalue.StartsWith(firstElem) Then
                     stresultvalue = stresultvalue.Remove(0, firstElem.Length)
                 End If
@@ -813,7 +813,7 @@ Partial Class EClaimRemittance
         Dim objclaim1 As New GenFunction()
         Dim filedet As String = ""
         Dim fileName1 As HtmlInputHidden
-        Dim resuls As Integer
+        Dim result As Integer
         Dim stresultvalue As String = ""
         Dim filedata As Byte() = Nothing
 
@@ -865,9 +865,9 @@ Partial Class EClaimRemittance
                     Exit For
                 End If
 
-                resuls = Transervice.DownloadTransactionFile(dhalogin, dhapass, fileid, filedet, filedata, errorMessage)
+                result = Transervice.DownloadTransactionFile(dhalogin, dhapass, fileid, filedet, filedata, errorMessage)
 
-                If resuls <> 0 Then
+                If result <> 0 Then
 
                     setalert(errorMessage)
                     Exit For
@@ -876,8 +876,8 @@ Partial Class EClaimRemittance
                 If Not IsNothing(filedata) Then
                     stresultvalue = System.Text.Encoding.UTF8.GetString(filedata)
 
-                    Dim ss = Split(stresultvalue, "<")
-                    Dim firstElem = ss(0)
+                    Dim parts = Split(stresultvalue, "<")
+                    Dim firstElem = parts(0)
                     If stresultvalue.StartsWith(firstElem) Then
                         stresultvalue = stresultvalue.Remove(0, firstElem.Length)
                     End If

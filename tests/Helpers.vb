@@ -26,7 +26,7 @@ Public Module TestDb
         Dim header As XmlNode = doc.SelectSingleNode("/Remittance.Advice/Header")
         Dim transDate As String = header("TransactionDate").InnerText
         Return New EClaimRemittanceBLL().LoaddummyXMLfile(New EclaimRemitanceLoadxmlDto With {
-            .RecordCount = CInt(header("RecordCount").InnerText), .Ttansdate = transDate, .SenderID = header("SenderID").InnerText,
+            .RecordCount = CInt(header("RecordCount").InnerText), .Transdate = transDate, .SenderID = header("SenderID").InnerText,
             .txtfilename = Path.GetFileName(file), .txtsenderID = header("SenderID").InnerText, .UserID = "u1", .XMLDoc = doc,
             .Trdate = Date.ParseExact(transDate.Substring(0, 10), "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture),
             .hosmulti = multihosp, .MHcode = hoCode}, "")

@@ -4,7 +4,7 @@ Namespace Cylaza.Mediware.CAS.Core
     Public Class EclaimRemitanceLoadxmlDto
         Public Property RecordCount As Integer
         ''' <summary>The header's transaction date and time as the file gives it (dd/MM/yyyy HH:mm).</summary>
-        Public Property Ttansdate As String
+        Public Property Transdate As String
         Public Property SenderID As String
         Public Property txtfilename As String
         Public Property txtsenderID As String

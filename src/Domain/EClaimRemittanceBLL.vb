@@ -38,7 +38,7 @@ Namespace Cylaza.Mediware.CAS.Domain
             Dim hocCode As String = Hospital(dto.hosmulti, dto.MHcode, "hoc_code").Rows(0)("hoc_code").ToString()
             Dim header As XmlNode = dto.XMLDoc.SelectSingleNode("/Remittance.Advice/Header")
             Dim transDate As Date
-            If Not Date.TryParseExact(dto.Ttansdate, "dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture, DateTimeStyles.None, transDate) Then transDate = dto.Trdate
+            If Not Date.TryParseExact(dto.Transdate, "dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture, DateTimeStyles.None, transDate) Then transDate = dto.Trdate
             Using con As OdbcConnection = Connect(), tran As OdbcTransaction = con.BeginTransaction()
                 If Query(con, tran, "SELECT rem_no FROM remittance WHERE sender_id = ? AND file_name = ?", dto.SenderID, dto.txtfilename).Rows.Count > 0 Then
                     erstring = "File " & dto.txtfilename & " from " & dto.SenderID & " is already loaded"
