@@ -118,7 +118,6 @@ Partial Class EClaimRemittance
             objUser.CheckSession()
         End If
         SLogid = Session("UserCode")
-        Dim dstexcel As New DataSet
         Dim fileName As String = "Report.xls"
         Dim sw As New System.IO.StringWriter()
         Dim hw As New System.Web.UI.HtmlTextWriter(sw)
@@ -133,9 +132,8 @@ Partial Class EClaimRemittance
         Dim multihosp As String = objeclaim.GetMultihosp()
 
 
-        Dim dths As New DataTable
+        Dim dths As DataTable
         Dim headLine As String = ""
-        Dim foot1 As String = ""
         Dim ftcontact As String = ""
         Dim hosname As String = ""
 
@@ -237,7 +235,7 @@ Partial Class EClaimRemittance
         End If
 
 
-        Dim dttable As New DataTable
+        Dim dttable As DataTable
         dttable = objremit.GetRemitanceDetails(txtremid.Value, txtFile.Value, frdate, todate, rdolInclude.SelectedValue, subcode, subname, "", "")
 
         If dttable.Rows.Count > 0 Then
@@ -279,7 +277,7 @@ Partial Class EClaimRemittance
     Private Sub LoadRemittance(ByVal nRemitanceNo As Long)
         Try
             Dim objRem As EClaimRemittanceBLL = New EClaimRemittanceBLL()
-            Dim dt As New DataTable
+            Dim dt As DataTable
 
             dt = objRem.Getloadremitance(nRemitanceNo)
             lblFileName.Text = ""
@@ -350,7 +348,6 @@ Partial Class EClaimRemittance
             objUser.CheckSession()
         End If
         SLogid = Session("UserCode")
-        Dim dstexcel As New DataSet
         Dim fileName As String = "Report.xls"
         Dim sw As New System.IO.StringWriter()
         Dim hw As New System.Web.UI.HtmlTextWriter(sw)
@@ -365,9 +362,8 @@ Partial Class EClaimRemittance
 
         Dim multihosp As String = objeclaim.GetMultihosp()
 
-        Dim dths As New DataTable
+        Dim dths As DataTable
         Dim head As String = ""
-        Dim foot As String = ""
         Dim ftcontact As String = ""
         Dim hosname As String = ""
         dths = objeclaimremittance.GetHospitalAddr(multihosp, Trim(Session("HoCode")))
@@ -469,7 +465,6 @@ Partial Class EClaimRemittance
 
         Dim objclaim As Cylaza.Mediware.CAS.Domain.EClaimBLL = New Cylaza.Mediware.CAS.Domain.EClaimBLL()
         Dim dtsubm As DataTable
-        dtsubm = New DataTable()
 
 
         dtsubm = objclaim.GetParmval("DHALoginName")
@@ -502,8 +497,6 @@ Partial Class EClaimRemittance
             Exit Sub
         End If
 
-        Dim payerCode As String
-        payerCode = hidpayer.Value
         Dim intresult As Integer = Transervice.SearchTransactions(dhalogin,
                                                          dhapass,
                                                          2,
@@ -527,8 +520,6 @@ Partial Class EClaimRemittance
             setalert(errorMessage)
             Exit Sub
         End If
-        Dim RecCount As Integer
-        RecCount = 0
         Dim xmlDocnew As New XmlDocument()
         Dim fileTable As New System.Data.DataTable()
 
@@ -613,9 +604,7 @@ Partial Class EClaimRemittance
 
         Dim objclaim As Cylaza.Mediware.CAS.Domain.EClaimBLL = New Cylaza.Mediware.CAS.Domain.EClaimBLL()
         Dim objclaimremittance As Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL = New Cylaza.Mediware.CAS.Domain.EClaimRemittanceBLL()
-        Dim loadAdapter As Odbc.OdbcDataAdapter
         Dim Path, multihosp As String
-        Path = ""
         Path = Server.MapPath(".") + "\ReportFolder\"
         Try
 
@@ -644,7 +633,7 @@ Partial Class EClaimRemittance
 
         txtSenderid.Text = senderid
 
-        Dim dtsender As New DataTable
+        Dim dtsender As DataTable
         multihosp = objclaim.GetMultihosp()
         dtsender = objclaimremittance.Gethossenderid(multihosp, Trim(Session("HoCode")))
         hossendid = IIf(IsDBNull(dtsender.Rows(0)("HOC_senderid")) = True, "", dtsender.Rows(0)("HOC_senderid"))
@@ -675,7 +664,6 @@ Partial Class EClaimRemittance
             Transdte = TransactionDates
 
         End If
-        loadAdapter = New Odbc.OdbcDataAdapter()
         Try
             Dim loadDto As New EclaimRemitanceLoadxmlDto()
             loadDto.RecordCount = RecordCount
@@ -711,11 +699,8 @@ Partial Class EClaimRemittance
     Protected Sub grdList_ItemCommand(ByVal source As Object, ByVal e As System.Web.UI.WebControls.DataGridCommandEventArgs) Handles grdList.ItemCommand
         Dim fileid As String
         Dim filename As String
-        Dim userId As String
         Dim filedata As Byte()
-        Dim objclaim As New GenFunction()
         Dim filedet As String = ""
-        Dim fileName1 As HtmlInputHidden
         Dim result As Integer
         Dim stresultvalue As String = ""
         hdnfileid.Value = ""
@@ -724,7 +709,6 @@ Partial Class EClaimRemittance
         If e.CommandName = "Download" Then
 
             Dim txtNameArea As HtmlTextArea = DirectCast(e.Item.Cells(2).FindControl("txtfilename"), HtmlTextArea)
-            fileName1 = DirectCast(e.Item.Cells(2).FindControl("hidfilename"), HtmlInputHidden)
             hdnfileid.Value = e.Item.Cells(1).Text
             If txtNameArea.Value = "" Then
                 RunScript("ShowError('Warning','File Name Cannot Be Null');", True)
@@ -741,9 +725,8 @@ Partial Class EClaimRemittance
 
 
             Dim dtsubm As DataTable
-            Dim objclaim1 As Cylaza.Mediware.CAS.Domain.EClaimBLL = New Cylaza.Mediware.CAS.Domain.EClaimBLL()
-            dtsubm = New DataTable()
-            dtsubm = objclaim1.GetParmval("DHALoginName")
+            Dim objclaim As Cylaza.Mediware.CAS.Domain.EClaimBLL = New Cylaza.Mediware.CAS.Domain.EClaimBLL()
+            dtsubm = objclaim.GetParmval("DHALoginName")
 
             If dtsubm.Rows.Count > 0 Then
                 dhalogin = IIf(IsDBNull(dtsubm.Rows(0)("paramvalue")) = True, 0, dtsubm.Rows(0)("paramvalue"))
@@ -753,7 +736,7 @@ Partial Class EClaimRemittance
             End If
 
             dtsubm.Clear()
-            dtsubm = objclaim1.GetParmval("DHALoginPassword")
+            dtsubm = objclaim.GetParmval("DHALoginPassword")
 
             If dtsubm.Rows.Count > 0 Then
                 dhapass = IIf(IsDBNull(dtsubm.Rows(0)("paramvalue")) = True, 0, dtsubm.Rows(0)("paramvalue"))
@@ -809,10 +792,7 @@ Partial Class EClaimRemittance
     Protected Sub btSave_Click(sender As Object, e As EventArgs) Handles btSave.Click
         Dim fileid As String
         Dim filename As String
-        Dim userId As String
-        Dim objclaim1 As New GenFunction()
         Dim filedet As String = ""
-        Dim fileName1 As HtmlInputHidden
         Dim result As Integer
         Dim stresultvalue As String = ""
         Dim filedata As Byte() = Nothing
@@ -825,7 +805,6 @@ Partial Class EClaimRemittance
             If (CType(grdList.Items(i).FindControl("chkSelect"), CheckBox).Checked) Then
 
                 Dim txtNameArea As HtmlTextArea = DirectCast(grdList.Items(i).FindControl("txtfilename"), HtmlTextArea)
-                fileName1 = DirectCast(grdList.Items(i).FindControl("hidfilename"), HtmlInputHidden)
                 hdnfileid.Value = grdList.Items(i).Cells(1).Text
                 If txtNameArea.Value = "" Then
                     RunScript("ShowError('Warning','File Name Cannot Be Null');", True)
@@ -845,7 +824,6 @@ Partial Class EClaimRemittance
 
                 Dim dtsubm As DataTable
                 Dim objclaim As Cylaza.Mediware.CAS.Domain.EClaimBLL = New Cylaza.Mediware.CAS.Domain.EClaimBLL()
-                dtsubm = New DataTable()
                 dtsubm = objclaim.GetParmval("DHALoginName")
 
                 If dtsubm.Rows.Count > 0 Then
